@@ -1,6 +1,6 @@
 Namespace My
 
-    'NOTA: questo file è generato automaticamente; non modificarlo direttamente.
+    'Il framework dell'applicazione apre Form1 come form principale.
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
