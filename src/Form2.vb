@@ -40,11 +40,10 @@ Public Class Form2
             Label5.Text = "..."
         End If
 
-        ' And binds tighter than Or, so this reads (CheckBox13 And CheckBox18 And CheckBox1) Or
-        ' CheckBox2. Ticking CheckBox2 alone is enough to enter.
+        ' Either symptom enters only with both "nessuno" boxes (CheckBox13 and CheckBox18) ticked.
         If CheckBox13.CheckState = CheckState.Checked And CheckBox18.CheckState = CheckState.Checked And _
-            CheckBox1.CheckState = CheckState.Checked Or _
-        CheckBox2.CheckState = CheckState.Checked Then
+            (CheckBox1.CheckState = CheckState.Checked Or _
+        CheckBox2.CheckState = CheckState.Checked) Then
             ' This replaces the text set a few lines above, and resets the two warning labels.
             Label5.Text = "6 ore di osservazione, non TAC, dimissione con foglio di raccomandazioni"
             Label3.Text = "..."
